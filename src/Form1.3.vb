@@ -1,0 +1,261 @@
+Partial Public Class Form1
+    Inherits Form
+
+    ''' <summary>
+    ''' Copies every edited value from the form into careerSavegame.xml and vehicles.xml in the
+    ''' chosen folder. Both files are loaded and changed in memory first and written only at the
+    ''' end.
+    ''' </summary>
+    Public Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
+        ' In VB, comparing a String to Nothing with = also matches an empty string, so a blank
+        ' folder box stops here as well.
+        If cbPfad.Text = Nothing Then
+            MsgBox("First select a savegame!", MsgBoxStyle.Critical)
+            Return
+        End If
+        ' The folder text is used as is, with the fixed file names appended after a backslash.
+        Dim filenameSavegame As String = cbPfad.Text & "\careerSavegame.xml"
+        Dim filenameVehicles As String = cbPfad.Text & "\vehicles.xml"
+        ' Load throws if the file is missing or is not well-formed XML. At that point nothing has
+        ' been written yet, so the save folder is left unchanged.
+        Dim savegameRoot As XElement = XElement.Load(filenameSavegame)
+        ' Only statistics elements directly under the root are searched. Every matching money
+        ' element gets the same text, and if there is none the value is silently skipped.
+        For Each item In savegameRoot.Elements("statistics").Elements("money").Select(Function(element) element)
+            item.Value = tbMoney.Text.ToString
+        Next
+        For Each item In savegameRoot.Elements("statistics").Elements("loan").Select(Function(element) element)
+            item.Value = tbLoan.Text.ToString
+        Next
+        ' This load runs after the savegame edits but before any Save. A failure here still leaves
+        ' both files on disk untouched.
+        Dim vehiclesRoot As XElement = XElement.Load(filenameVehicles)
+        'Animals
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Where(Function(element) CStr(element.Attribute("className")) = "Chicken")
+            ' Elements only looks at direct children of the root, so objects nested deeper are
+            ' never touched. If a matching object lacks the attribute, Attribute returns Nothing
+            ' and .Value throws, which aborts the save before either file is written.
+            item.Attribute("numAnimals0").Value = tbChickens.Text.ToString
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Where(Function(element) CStr(element.Attribute("className")) = "Chicken")
+            ' The second box of each animal pair goes to numAnimals1, and the first box (above) to
+            ' numAnimals0. The same split holds for pigs, sheep and cows.
+            item.Attribute("numAnimals1").Value = tbchickenmale.Text.ToString
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Where(Function(element) CStr(element.Attribute("className")) = "Pig")
+            item.Attribute("numAnimals0").Value = tbPigs.Text.ToString
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Where(Function(element) CStr(element.Attribute("className")) = "Pig")
+            item.Attribute("numAnimals1").Value = tbpigsmale.Text.ToString
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Where(Function(element) CStr(element.Attribute("className")) = "Sheep")
+            item.Attribute("numAnimals0").Value = tbSheeps.Text.ToString
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Where(Function(element) CStr(element.Attribute("className")) = "Sheep")
+            item.Attribute("numAnimals1").Value = tbsheepsmale.Text.ToString
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Where(Function(element) CStr(element.Attribute("className")) = "Cow")
+            item.Attribute("numAnimals0").Value = tbCows.Text.ToString
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Where(Function(element) CStr(element.Attribute("className")) = "Cow")
+            item.Attribute("numAnimals1").Value = tbcowsmale.Text.ToString
+        Next
+        ' This is not filtered by className. Every fillLevelMilk child of any top-level object
+        ' gets the same level.
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("fillLevelMilk").Select(Function(element) element)
+            item.Attribute("fillLevel").Value = tbMilk.Text.ToString
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Where(Function(element) CStr(element.Attribute("className")) = "Chicken")
+            ' Eggs are stored as numActivePickupObjects on the Chicken object, not as a fill
+            ' level.
+            item.Attribute("numActivePickupObjects").Value = tbEggs.Text.ToString
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Where(Function(element) CStr(element.Attribute("className")) = "Cow")
+            ' Solid and liquid manure are separate attributes on the same Cow or Pig object, so
+            ' each needs its own box and loop.
+            item.Attribute("manureFillLevel").Value = tbmcow.Text.ToString
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Where(Function(element) CStr(element.Attribute("className")) = "Cow")
+            item.Attribute("liquidManureFillLevel").Value = tblmcow.Text.ToString
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Where(Function(element) CStr(element.Attribute("className")) = "Pig")
+            item.Attribute("manureFillLevel").Value = tbmpig.Text.ToString
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Where(Function(element) CStr(element.Attribute("className")) = "Pig")
+            item.Attribute("liquidManureFillLevel").Value = tblmpig.Text.ToString
+        Next
+        'Storage
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("node").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Storage_storage1")
+            If CStr(item.Parent.Attribute("saveId")) = "Storage_storage1" Then
+                item.Attribute("fillLevel").Value = tbWheat.Text.ToString
+            End If
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("node").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Storage_storage1")
+            If CStr(item.Parent.Attribute("saveId")) = "Storage_storage1" Then
+                item.Attribute("fillLevel").Value = tbBarley.Text.ToString
+            End If
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("node").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Storage_storage1")
+            If CStr(item.Parent.Attribute("saveId")) = "Storage_storage1" Then
+                item.Attribute("fillLevel").Value = tbRape.Text.ToString
+            End If
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("node").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Storage_storage1")
+            If CStr(item.Parent.Attribute("saveId")) = "Storage_storage1" Then
+                item.Attribute("fillLevel").Value = tbSunflower.Text.ToString
+            End If
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("node").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Storage_storage1")
+            If CStr(item.Parent.Attribute("saveId")) = "Storage_storage1" Then
+                item.Attribute("fillLevel").Value = tbsoybean.Text.ToString
+            End If
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("node").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Storage_storage1")
+            If CStr(item.Parent.Attribute("saveId")) = "Storage_storage1" Then
+                item.Attribute("fillLevel").Value = tbmaize.Text.ToString
+            End If
+        Next
+        'Pig Silo
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_pig")
+            If CStr(item.Parent.Attribute("saveId")) = "Animals_pig" Then
+                item.Attribute("fillLevel").Value = tbpswheat.Text.ToString
+            End If
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_pig")
+            If CStr(item.Parent.Attribute("saveId")) = "Animals_pig" Then
+                item.Attribute("fillLevel").Value = tbpsbarley.Text.ToString
+            End If
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_pig")
+            If CStr(item.Parent.Attribute("saveId")) = "Animals_pig" Then
+                item.Attribute("fillLevel").Value = tbpsrape.Text.ToString
+            End If
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_pig")
+            If CStr(item.Parent.Attribute("saveId")) = "Animals_pig" Then
+                item.Attribute("fillLevel").Value = tbpssunflower.Text.ToString
+            End If
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_pig")
+            If CStr(item.Parent.Attribute("saveId")) = "Animals_pig" Then
+                item.Attribute("fillLevel").Value = tbpssoybean.Text.ToString
+            End If
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_pig")
+            If CStr(item.Parent.Attribute("saveId")) = "Animals_pig" Then
+                item.Attribute("fillLevel").Value = tbpsmaize.Text.ToString
+            End If
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_pig")
+            If CStr(item.Parent.Attribute("saveId")) = "Animals_pig" Then
+                item.Attribute("fillLevel").Value = tbpspotato.Text.ToString
+            End If
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_pig")
+            If CStr(item.Parent.Attribute("saveId")) = "Animals_pig" Then
+                item.Attribute("fillLevel").Value = tbpssugarbeet.Text.ToString
+            End If
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_pig")
+            If CStr(item.Parent.Attribute("saveId")) = "Animals_pig" Then
+                item.Attribute("fillLevel").Value = tbpsstraw.Text.ToString
+            End If
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_pig")
+            If CStr(item.Parent.Attribute("saveId")) = "Animals_pig" Then
+                item.Attribute("fillLevel").Value = tbpswater.Text.ToString
+            End If
+        Next
+        'Sheep Silo
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_sheep")
+            If CStr(item.Parent.Attribute("saveId")) = "Animals_sheep" Then
+                item.Attribute("fillLevel").Value = tbssGrass.Text.ToString
+            End If
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_sheep")
+            If CStr(item.Parent.Attribute("saveId")) = "Animals_sheep" Then
+                item.Attribute("fillLevel").Value = tbsswater.Text.ToString
+            End If
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_sheep")
+            If CStr(item.Parent.Attribute("saveId")) = "Animals_sheep" Then
+                item.Attribute("fillLevel").Value = tbsshay.Text.ToString
+            End If
+        Next
+        'Cow Silo
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_cow")
+            If CStr(item.Parent.Attribute("saveId")) = "Animals_cow" Then
+                item.Attribute("fillLevel").Value = tbcsstraw.Text.ToString
+            End If
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_cow")
+            If CStr(item.Parent.Attribute("saveId")) = "Animals_cow" Then
+                item.Attribute("fillLevel").Value = tbcssilage1.Text.ToString
+            End If
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_cow")
+            If CStr(item.Parent.Attribute("saveId")) = "Animals_cow" Then
+                item.Attribute("fillLevel").Value = tbcssilage2.Text.ToString
+            End If
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_cow")
+            If CStr(item.Parent.Attribute("saveId")) = "Animals_cow" Then
+                item.Attribute("fillLevel").Value = tbcspowerfood1.Text.ToString
+            End If
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_cow")
+            If CStr(item.Parent.Attribute("saveId")) = "Animals_cow" Then
+                item.Attribute("fillLevel").Value = tbcspowerfood2.Text.ToString
+            End If
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_cow")
+            If CStr(item.Parent.Attribute("saveId")) = "Animals_cow" Then
+                item.Attribute("fillLevel").Value = tbcshay1.Text.ToString
+            End If
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_cow")
+            If CStr(item.Parent.Attribute("saveId")) = "Animals_cow" Then
+                item.Attribute("fillLevel").Value = tbcshay2.Text.ToString
+            End If
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_cow")
+            If CStr(item.Parent.Attribute("saveId")) = "Animals_cow" Then
+                item.Attribute("fillLevel").Value = tbcswater.Text.ToString
+            End If
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_cow")
+            If CStr(item.Parent.Attribute("saveId")) = "Animals_cow" Then
+                item.Attribute("fillLevel").Value = tbcsgrass1.Text.ToString
+            End If
+        Next
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_cow")
+            If CStr(item.Parent.Attribute("saveId")) = "Animals_cow" Then
+                item.Attribute("fillLevel").Value = tbcsgrass2.Text.ToString
+            End If
+        Next
+        'BGA
+        For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Where(Function(element) CStr(element.Attribute("className")) = "ProductionPointAnimalFoodBasic")
+            ' Every object with this className gets the same digestate level.
+            item.Attribute("digestateSiloFillLevel").Value = tbbga.Text.ToString
+        Next
+        ' Vehicles are changed only when the box is ticked. Otherwise their dirt values stay as
+        ' loaded.
+        If cbCleanvehicle.Checked Then
+            ' The filter keeps only vehicles that already carry a dirtAmount attribute, so the
+            ' assignment below never hits a missing attribute. No attribute is added to vehicles
+            ' without one.
+            For Each item In vehiclesRoot.Elements("vehicle").Where(Function(element) CBool(element.Attribute("dirtAmount") Is Nothing) = False).Select(Function(element) element)
+                ' Zero is written as the string "0" because attribute values are text.
+                item.Attribute("dirtAmount").Value = "0"
+            Next
+        End If
+        ' The savegame is written before vehicles.xml. If the second Save fails,
+        ' careerSavegame.xml already holds the new money and loan while vehicles.xml keeps its old
+        ' content.
+        savegameRoot.Save(filenameSavegame)
+        vehiclesRoot.Save(filenameVehicles)
+        ' This is reached only when both Save calls return without throwing.
+        MsgBox("Saved successfully!", MsgBoxStyle.Information)
+    End Sub
+
+End Class
