@@ -86,150 +86,150 @@ Partial Public Class Form1
         Next
         'Storage
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("node").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Storage_storage1")
-            If CStr(item.Parent.Attribute("saveId")) = "Storage_storage1" Then
+            If CStr(item.Attribute("fillType")) = "wheat" Then
                 item.Attribute("fillLevel").Value = tbWheat.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("node").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Storage_storage1")
-            If CStr(item.Parent.Attribute("saveId")) = "Storage_storage1" Then
+            If CStr(item.Attribute("fillType")) = "barley" Then
                 item.Attribute("fillLevel").Value = tbBarley.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("node").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Storage_storage1")
-            If CStr(item.Parent.Attribute("saveId")) = "Storage_storage1" Then
+            If CStr(item.Attribute("fillType")) = "rape" Then
                 item.Attribute("fillLevel").Value = tbRape.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("node").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Storage_storage1")
-            If CStr(item.Parent.Attribute("saveId")) = "Storage_storage1" Then
+            If CStr(item.Attribute("fillType")) = "sunflower" Then
                 item.Attribute("fillLevel").Value = tbSunflower.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("node").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Storage_storage1")
-            If CStr(item.Parent.Attribute("saveId")) = "Storage_storage1" Then
+            If CStr(item.Attribute("fillType")) = "soybean" Then
                 item.Attribute("fillLevel").Value = tbsoybean.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("node").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Storage_storage1")
-            If CStr(item.Parent.Attribute("saveId")) = "Storage_storage1" Then
+            If CStr(item.Attribute("fillType")) = "maize" Then
                 item.Attribute("fillLevel").Value = tbmaize.Text.ToString
             End If
         Next
         'Pig Silo
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_pig")
-            If CStr(item.Parent.Attribute("saveId")) = "Animals_pig" Then
+            If CStr(item.Attribute("fillType")) = "wheat" Then
                 item.Attribute("fillLevel").Value = tbpswheat.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_pig")
-            If CStr(item.Parent.Attribute("saveId")) = "Animals_pig" Then
+            If CStr(item.Attribute("fillType")) = "barley" Then
                 item.Attribute("fillLevel").Value = tbpsbarley.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_pig")
-            If CStr(item.Parent.Attribute("saveId")) = "Animals_pig" Then
+            If CStr(item.Attribute("fillType")) = "rape" Then
                 item.Attribute("fillLevel").Value = tbpsrape.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_pig")
-            If CStr(item.Parent.Attribute("saveId")) = "Animals_pig" Then
+            If CStr(item.Attribute("fillType")) = "sunflower" Then
                 item.Attribute("fillLevel").Value = tbpssunflower.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_pig")
-            If CStr(item.Parent.Attribute("saveId")) = "Animals_pig" Then
+            If CStr(item.Attribute("fillType")) = "soybean" Then
                 item.Attribute("fillLevel").Value = tbpssoybean.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_pig")
-            If CStr(item.Parent.Attribute("saveId")) = "Animals_pig" Then
+            If CStr(item.Attribute("fillType")) = "maize" Then
                 item.Attribute("fillLevel").Value = tbpsmaize.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_pig")
-            If CStr(item.Parent.Attribute("saveId")) = "Animals_pig" Then
+            If CStr(item.Attribute("fillType")) = "potato" Then
                 item.Attribute("fillLevel").Value = tbpspotato.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_pig")
-            If CStr(item.Parent.Attribute("saveId")) = "Animals_pig" Then
+            If CStr(item.Attribute("fillType")) = "sugarBeet" Then
                 item.Attribute("fillLevel").Value = tbpssugarbeet.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_pig")
-            If CStr(item.Parent.Attribute("saveId")) = "Animals_pig" Then
+            If CStr(item.Attribute("fillType")) = "straw" Then
                 item.Attribute("fillLevel").Value = tbpsstraw.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_pig")
-            If CStr(item.Parent.Attribute("saveId")) = "Animals_pig" Then
+            If CStr(item.Attribute("fillType")) = "water" Then
                 item.Attribute("fillLevel").Value = tbpswater.Text.ToString
             End If
         Next
         'Sheep Silo
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_sheep")
-            If CStr(item.Parent.Attribute("saveId")) = "Animals_sheep" Then
+            If CStr(item.Attribute("fillType")) = "grass" Then
                 item.Attribute("fillLevel").Value = tbssGrass.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_sheep")
-            If CStr(item.Parent.Attribute("saveId")) = "Animals_sheep" Then
+            If CStr(item.Attribute("fillType")) = "water" Then
                 item.Attribute("fillLevel").Value = tbsswater.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_sheep")
-            If CStr(item.Parent.Attribute("saveId")) = "Animals_sheep" Then
+            If CStr(item.Attribute("fillType")) = "hay" Then
                 item.Attribute("fillLevel").Value = tbsshay.Text.ToString
             End If
         Next
         'Cow Silo
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_cow")
-            If CStr(item.Parent.Attribute("saveId")) = "Animals_cow" Then
+            If CStr(item.Attribute("fillType")) = "straw" Then
                 item.Attribute("fillLevel").Value = tbcsstraw.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_cow")
-            If CStr(item.Parent.Attribute("saveId")) = "Animals_cow" Then
+            If CStr(item.Attribute("fillType")) = "silage" AndAlso item.ElementsBeforeSelf("tipTriggerFillLevel").Count(Function(entry) CStr(entry.Attribute("fillType")) = "silage") = 0 Then
                 item.Attribute("fillLevel").Value = tbcssilage1.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_cow")
-            If CStr(item.Parent.Attribute("saveId")) = "Animals_cow" Then
+            If CStr(item.Attribute("fillType")) = "silage" AndAlso item.ElementsBeforeSelf("tipTriggerFillLevel").Count(Function(entry) CStr(entry.Attribute("fillType")) = "silage") = 1 Then
                 item.Attribute("fillLevel").Value = tbcssilage2.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_cow")
-            If CStr(item.Parent.Attribute("saveId")) = "Animals_cow" Then
+            If CStr(item.Attribute("fillType")) = "powerFood" AndAlso item.ElementsBeforeSelf("tipTriggerFillLevel").Count(Function(entry) CStr(entry.Attribute("fillType")) = "powerFood") = 0 Then
                 item.Attribute("fillLevel").Value = tbcspowerfood1.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_cow")
-            If CStr(item.Parent.Attribute("saveId")) = "Animals_cow" Then
+            If CStr(item.Attribute("fillType")) = "powerFood" AndAlso item.ElementsBeforeSelf("tipTriggerFillLevel").Count(Function(entry) CStr(entry.Attribute("fillType")) = "powerFood") = 1 Then
                 item.Attribute("fillLevel").Value = tbcspowerfood2.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_cow")
-            If CStr(item.Parent.Attribute("saveId")) = "Animals_cow" Then
+            If CStr(item.Attribute("fillType")) = "hay" AndAlso item.ElementsBeforeSelf("tipTriggerFillLevel").Count(Function(entry) CStr(entry.Attribute("fillType")) = "hay") = 0 Then
                 item.Attribute("fillLevel").Value = tbcshay1.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_cow")
-            If CStr(item.Parent.Attribute("saveId")) = "Animals_cow" Then
+            If CStr(item.Attribute("fillType")) = "hay" AndAlso item.ElementsBeforeSelf("tipTriggerFillLevel").Count(Function(entry) CStr(entry.Attribute("fillType")) = "hay") = 1 Then
                 item.Attribute("fillLevel").Value = tbcshay2.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_cow")
-            If CStr(item.Parent.Attribute("saveId")) = "Animals_cow" Then
+            If CStr(item.Attribute("fillType")) = "water" Then
                 item.Attribute("fillLevel").Value = tbcswater.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_cow")
-            If CStr(item.Parent.Attribute("saveId")) = "Animals_cow" Then
+            If CStr(item.Attribute("fillType")) = "grass" AndAlso item.ElementsBeforeSelf("tipTriggerFillLevel").Count(Function(entry) CStr(entry.Attribute("fillType")) = "grass") = 0 Then
                 item.Attribute("fillLevel").Value = tbcsgrass1.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_cow")
-            If CStr(item.Parent.Attribute("saveId")) = "Animals_cow" Then
+            If CStr(item.Attribute("fillType")) = "grass" AndAlso item.ElementsBeforeSelf("tipTriggerFillLevel").Count(Function(entry) CStr(entry.Attribute("fillType")) = "grass") = 1 Then
                 item.Attribute("fillLevel").Value = tbcsgrass2.Text.ToString
             End If
         Next
