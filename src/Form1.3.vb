@@ -189,32 +189,32 @@ Partial Public Class Form1
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_cow")
-            If CStr(item.Attribute("fillType")) = "silage" AndAlso item.ElementsBeforeSelf("tipTriggerFillLevel").Count(Function(entry) CStr(entry.Attribute("fillType")) = "silage") = 0 Then
+            If CStr(item.Attribute("fillType")) = "silage" AndAlso PlaceOfFillType(item) = 1 Then
                 item.Attribute("fillLevel").Value = tbcssilage1.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_cow")
-            If CStr(item.Attribute("fillType")) = "silage" AndAlso item.ElementsBeforeSelf("tipTriggerFillLevel").Count(Function(entry) CStr(entry.Attribute("fillType")) = "silage") = 1 Then
+            If CStr(item.Attribute("fillType")) = "silage" AndAlso PlaceOfFillType(item) = 2 Then
                 item.Attribute("fillLevel").Value = tbcssilage2.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_cow")
-            If CStr(item.Attribute("fillType")) = "powerFood" AndAlso item.ElementsBeforeSelf("tipTriggerFillLevel").Count(Function(entry) CStr(entry.Attribute("fillType")) = "powerFood") = 0 Then
+            If CStr(item.Attribute("fillType")) = "powerFood" AndAlso PlaceOfFillType(item) = 1 Then
                 item.Attribute("fillLevel").Value = tbcspowerfood1.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_cow")
-            If CStr(item.Attribute("fillType")) = "powerFood" AndAlso item.ElementsBeforeSelf("tipTriggerFillLevel").Count(Function(entry) CStr(entry.Attribute("fillType")) = "powerFood") = 1 Then
+            If CStr(item.Attribute("fillType")) = "powerFood" AndAlso PlaceOfFillType(item) = 2 Then
                 item.Attribute("fillLevel").Value = tbcspowerfood2.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_cow")
-            If CStr(item.Attribute("fillType")) = "hay" AndAlso item.ElementsBeforeSelf("tipTriggerFillLevel").Count(Function(entry) CStr(entry.Attribute("fillType")) = "hay") = 0 Then
+            If CStr(item.Attribute("fillType")) = "hay" AndAlso PlaceOfFillType(item) = 1 Then
                 item.Attribute("fillLevel").Value = tbcshay1.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_cow")
-            If CStr(item.Attribute("fillType")) = "hay" AndAlso item.ElementsBeforeSelf("tipTriggerFillLevel").Count(Function(entry) CStr(entry.Attribute("fillType")) = "hay") = 1 Then
+            If CStr(item.Attribute("fillType")) = "hay" AndAlso PlaceOfFillType(item) = 2 Then
                 item.Attribute("fillLevel").Value = tbcshay2.Text.ToString
             End If
         Next
@@ -224,12 +224,12 @@ Partial Public Class Form1
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_cow")
-            If CStr(item.Attribute("fillType")) = "grass" AndAlso item.ElementsBeforeSelf("tipTriggerFillLevel").Count(Function(entry) CStr(entry.Attribute("fillType")) = "grass") = 0 Then
+            If CStr(item.Attribute("fillType")) = "grass" AndAlso PlaceOfFillType(item) = 1 Then
                 item.Attribute("fillLevel").Value = tbcsgrass1.Text.ToString
             End If
         Next
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_cow")
-            If CStr(item.Attribute("fillType")) = "grass" AndAlso item.ElementsBeforeSelf("tipTriggerFillLevel").Count(Function(entry) CStr(entry.Attribute("fillType")) = "grass") = 1 Then
+            If CStr(item.Attribute("fillType")) = "grass" AndAlso PlaceOfFillType(item) = 2 Then
                 item.Attribute("fillLevel").Value = tbcsgrass2.Text.ToString
             End If
         Next

@@ -27,6 +27,15 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' The entry's place among the tipTriggerFillLevel entries of its own fill type under the same
+    ''' parent: 1 for the first, 2 for the second. Of each cow pair, the (field) box ...1 is the
+    ''' first entry and the (cowshed) box ...2 the second.
+    ''' </summary>
+    Private Shared Function PlaceOfFillType(item As XElement) As Integer
+        Return item.ElementsBeforeSelf("tipTriggerFillLevel").Count(Function(entry) CStr(entry.Attribute("fillType")) = CStr(item.Attribute("fillType"))) + 1
+    End Function
+
+    ''' <summary>
     ''' Puts the folder into cbPfad and shows the values of its careerSavegame.xml and vehicles.xml,
     ''' each read from the element or attribute that btnSave_Click writes that box to. A box whose
     ''' entry is not in the file keeps its text.
@@ -118,10 +127,8 @@ Partial Public Class Form1
         Next
         'Cow Silo
         For Each item In vehiclesRoot.Elements("onCreateLoadedObject").Elements("tipTriggerFillLevel").Where(Function(element) CStr(element.Parent.Attribute("saveId")) = "Animals_cow")
-            ' The key is the fill type and the entry's place among those of its fill type: of each
-            ' pair, the (field) box ...1 shows the first entry and the (cowshed) box ...2 the second.
-            Dim place As Integer = item.ElementsBeforeSelf("tipTriggerFillLevel").Count(Function(entry) CStr(entry.Attribute("fillType")) = CStr(item.Attribute("fillType"))) + 1
-            Select Case CStr(item.Attribute("fillType")) & place
+            ' The key is the fill type and the entry's place among those of its fill type.
+            Select Case CStr(item.Attribute("fillType")) & PlaceOfFillType(item)
                 Case "straw1" : tbcsstraw.Text = item.Attribute("fillLevel").Value
                 Case "water1" : tbcswater.Text = item.Attribute("fillLevel").Value
                 Case "grass1" : tbcsgrass1.Text = item.Attribute("fillLevel").Value
