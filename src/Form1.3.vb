@@ -8,8 +8,9 @@ Partial Public Class Form1
     ''' </summary>
     Public Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         ' In VB, comparing a String to Nothing with = also matches an empty string, so a blank
-        ' folder box stops here as well.
-        If cbPfad.Text = Nothing Then
+        ' folder box stops here as well. So does a folder that was typed in but not loaded
+        ' (Pfadzucs is set only by LoadSavegame), whose values would be overwritten by the boxes.
+        If cbPfad.Text = Nothing OrElse Pfadzucs <> cbPfad.Text & "\careerSavegame.xml" Then
             MsgBox("First select a savegame!", MsgBoxStyle.Critical)
             Return
         End If

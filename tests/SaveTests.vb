@@ -4,7 +4,7 @@ Public Class SaveTests
         Dim folder = MakeFolder()
         Dim expected = New Dictionary(Of String, XElement) From {{"careerSavegame.xml", Read(folder, "careerSavegame.xml")}, {"vehicles.xml", Read(folder, "vehicles.xml")}}
         Using form = ShownForm()
-            form.cbPfad.Text = folder
+            form.LoadSavegame(folder)
             For i = 0 To Entries.Length - 1
                 Box(form, Entries(i)(0)).Text = CStr(9000 + i)
                 Dim entry = Find(expected(Entries(i)(1)), Entries(i)(2))
@@ -22,7 +22,7 @@ Public Class SaveTests
         For Each ticked In {True, False}
             Dim folder = MakeFolder()
             Using form = ShownForm()
-                form.cbPfad.Text = folder
+                form.LoadSavegame(folder)
                 form.cbCleanvehicle.Checked = ticked
                 Answer(Sub() form.btnSave_Click(form.btnSave, EventArgs.Empty))
             End Using
@@ -33,14 +33,17 @@ Public Class SaveTests
     End Sub
 
     <Fact>
-    Public Sub AnEmptyFolderBoxStopsWithAMessageAndWritesNothing()
+    Public Sub AnEmptyOrNotLoadedFolderStopsWithAMessageAndWritesNothing()
         Dim folder = MakeFolder()
         Dim before = IO.Directory.GetFiles(folder).Select(Function(f) IO.File.ReadAllText(f)).ToList()
-        Using form = ShownForm()
-            form.tbMoney.Text = "1"
-            Dim shown = Answer(Sub() form.btnSave_Click(form.btnSave, EventArgs.Empty)).Single()
-            Assert.EndsWith("|First select a savegame!", shown)
-        End Using
+        For Each typed In {"", folder}
+            Using form = ShownForm()
+                form.cbPfad.Text = typed
+                form.tbMoney.Text = "1"
+                Dim shown = Answer(Sub() form.btnSave_Click(form.btnSave, EventArgs.Empty)).Single()
+                Assert.EndsWith("|First select a savegame!", shown)
+            End Using
+        Next
         Assert.Equal(before, IO.Directory.GetFiles(folder).Select(Function(f) IO.File.ReadAllText(f)))
     End Sub
 End Class
