@@ -26,7 +26,7 @@ Partial Public Class Form1
     ''' This is the same confirmation and redirect as btnPaypal_Click, so a change to the text or
     ''' target belongs in both. The dialog stays English whatever language is selected.
     ''' </summary>
-    Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles DonateStripMenuItem.Click
+    Private Sub DonateStripMenuItem_Click(sender As Object, e As EventArgs) Handles DonateStripMenuItem.Click
         Dim dr As DialogResult = MessageBox.Show("Thank you for the donation!" & vbNewLine & "You will be redirected to Paypal..." & vbNewLine & "Agree?", "Donation", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
         ' The browser is opened only on Yes. No, or closing the dialog, does nothing.

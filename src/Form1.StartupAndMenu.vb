@@ -10,13 +10,13 @@ Partial Public Class Form1
         ' choice would.
         EnglishToolStripMenuItem.PerformClick()
     End Sub
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfoStripMenuItem.Click
+    Private Sub InfoStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfoStripMenuItem.Click
         MsgBox("© some Rights reserved" & vbNewLine & "Copyright by Jane Doe aka Nightowl" & vbNewLine & "2016", MsgBoxStyle.Information, "Infobox")
     End Sub
     ''' <summary>
     ''' End halts the process immediately, without raising form closing events.
     ''' </summary>
-    Private Sub BeendenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         End
     End Sub
 End Class
