@@ -29,7 +29,7 @@ Partial Class Form1
         Me.Label2 = New System.Windows.Forms.Label()
         Me.btnPfad = New System.Windows.Forms.Button()
         Me.cbPfad = New System.Windows.Forms.ComboBox()
-        Me.gpMoneyinfo = New System.Windows.Forms.GroupBox()
+        Me.gbMoneyinfo = New System.Windows.Forms.GroupBox()
         Me.PictureBox8 = New System.Windows.Forms.PictureBox()
         Me.PictureBox7 = New System.Windows.Forms.PictureBox()
         Me.tbLoan = New System.Windows.Forms.TextBox()
@@ -167,7 +167,7 @@ Partial Class Form1
         Me.tblmcow = New System.Windows.Forms.TextBox()
         Me.tbmcow = New System.Windows.Forms.TextBox()
         Me.lblmcow = New System.Windows.Forms.Label()
-        Me.pbSiloinfo = New System.Windows.Forms.GroupBox()
+        Me.gbSiloinfo = New System.Windows.Forms.GroupBox()
         Me.pbinfosilo = New System.Windows.Forms.PictureBox()
         Me.PictureBox14 = New System.Windows.Forms.PictureBox()
         Me.PictureBox13 = New System.Windows.Forms.PictureBox()
@@ -193,7 +193,7 @@ Partial Class Form1
         Me.ttip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.MenuStrip1.SuspendLayout()
         Me.gbSavegameinfo.SuspendLayout()
-        Me.gpMoneyinfo.SuspendLayout()
+        Me.gbMoneyinfo.SuspendLayout()
         CType(Me.PictureBox8, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox7, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.gbAnimalinfo.SuspendLayout()
@@ -247,7 +247,7 @@ Partial Class Form1
         CType(Me.PictureBox17, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox52, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox15, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.pbSiloinfo.SuspendLayout()
+        Me.gbSiloinfo.SuspendLayout()
         CType(Me.pbinfosilo, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox14, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox13, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -446,22 +446,22 @@ Partial Class Form1
         Me.cbPfad.Size = New System.Drawing.Size(788, 21)
         Me.cbPfad.TabIndex = 3
         '
-        'gpMoneyinfo
+        'gbMoneyinfo
         '
-        Me.gpMoneyinfo.BackColor = System.Drawing.Color.Transparent
-        Me.gpMoneyinfo.Controls.Add(Me.PictureBox8)
-        Me.gpMoneyinfo.Controls.Add(Me.PictureBox7)
-        Me.gpMoneyinfo.Controls.Add(Me.tbLoan)
-        Me.gpMoneyinfo.Controls.Add(Me.tbMoney)
-        Me.gpMoneyinfo.Controls.Add(Me.lblMoney)
-        Me.gpMoneyinfo.Controls.Add(Me.lblLoan)
-        Me.gpMoneyinfo.Font = New System.Drawing.Font("Britannic Bold", 9.75!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.gpMoneyinfo.Location = New System.Drawing.Point(281, 83)
-        Me.gpMoneyinfo.Name = "gpMoneyinfo"
-        Me.gpMoneyinfo.Size = New System.Drawing.Size(168, 149)
-        Me.gpMoneyinfo.TabIndex = 4
-        Me.gpMoneyinfo.TabStop = False
-        Me.gpMoneyinfo.Text = "money information"
+        Me.gbMoneyinfo.BackColor = System.Drawing.Color.Transparent
+        Me.gbMoneyinfo.Controls.Add(Me.PictureBox8)
+        Me.gbMoneyinfo.Controls.Add(Me.PictureBox7)
+        Me.gbMoneyinfo.Controls.Add(Me.tbLoan)
+        Me.gbMoneyinfo.Controls.Add(Me.tbMoney)
+        Me.gbMoneyinfo.Controls.Add(Me.lblMoney)
+        Me.gbMoneyinfo.Controls.Add(Me.lblLoan)
+        Me.gbMoneyinfo.Font = New System.Drawing.Font("Britannic Bold", 9.75!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.gbMoneyinfo.Location = New System.Drawing.Point(281, 83)
+        Me.gbMoneyinfo.Name = "gbMoneyinfo"
+        Me.gbMoneyinfo.Size = New System.Drawing.Size(168, 149)
+        Me.gbMoneyinfo.TabIndex = 4
+        Me.gbMoneyinfo.TabStop = False
+        Me.gbMoneyinfo.Text = "money information"
         '
         'PictureBox8
         '
@@ -1987,35 +1987,35 @@ Partial Class Form1
         Me.lblmcow.TabIndex = 45
         Me.lblmcow.Text = "Manure:"
         '
-        'pbSiloinfo
+        'gbSiloinfo
         '
-        Me.pbSiloinfo.BackColor = System.Drawing.Color.Transparent
-        Me.pbSiloinfo.Controls.Add(Me.pbinfosilo)
-        Me.pbSiloinfo.Controls.Add(Me.PictureBox14)
-        Me.pbSiloinfo.Controls.Add(Me.PictureBox13)
-        Me.pbSiloinfo.Controls.Add(Me.PictureBox12)
-        Me.pbSiloinfo.Controls.Add(Me.PictureBox11)
-        Me.pbSiloinfo.Controls.Add(Me.PictureBox10)
-        Me.pbSiloinfo.Controls.Add(Me.PictureBox9)
-        Me.pbSiloinfo.Controls.Add(Me.tbmaize)
-        Me.pbSiloinfo.Controls.Add(Me.lblmaize)
-        Me.pbSiloinfo.Controls.Add(Me.tbsoybean)
-        Me.pbSiloinfo.Controls.Add(Me.lblsoybean)
-        Me.pbSiloinfo.Controls.Add(Me.tbSunflower)
-        Me.pbSiloinfo.Controls.Add(Me.lblsunflower)
-        Me.pbSiloinfo.Controls.Add(Me.tbRape)
-        Me.pbSiloinfo.Controls.Add(Me.lblrape)
-        Me.pbSiloinfo.Controls.Add(Me.tbBarley)
-        Me.pbSiloinfo.Controls.Add(Me.lblbarley)
-        Me.pbSiloinfo.Controls.Add(Me.tbWheat)
-        Me.pbSiloinfo.Controls.Add(Me.lblWheat)
-        Me.pbSiloinfo.Font = New System.Drawing.Font("Britannic Bold", 9.75!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.pbSiloinfo.Location = New System.Drawing.Point(455, 83)
-        Me.pbSiloinfo.Name = "pbSiloinfo"
-        Me.pbSiloinfo.Size = New System.Drawing.Size(535, 149)
-        Me.pbSiloinfo.TabIndex = 6
-        Me.pbSiloinfo.TabStop = False
-        Me.pbSiloinfo.Text = "silo information"
+        Me.gbSiloinfo.BackColor = System.Drawing.Color.Transparent
+        Me.gbSiloinfo.Controls.Add(Me.pbinfosilo)
+        Me.gbSiloinfo.Controls.Add(Me.PictureBox14)
+        Me.gbSiloinfo.Controls.Add(Me.PictureBox13)
+        Me.gbSiloinfo.Controls.Add(Me.PictureBox12)
+        Me.gbSiloinfo.Controls.Add(Me.PictureBox11)
+        Me.gbSiloinfo.Controls.Add(Me.PictureBox10)
+        Me.gbSiloinfo.Controls.Add(Me.PictureBox9)
+        Me.gbSiloinfo.Controls.Add(Me.tbmaize)
+        Me.gbSiloinfo.Controls.Add(Me.lblmaize)
+        Me.gbSiloinfo.Controls.Add(Me.tbsoybean)
+        Me.gbSiloinfo.Controls.Add(Me.lblsoybean)
+        Me.gbSiloinfo.Controls.Add(Me.tbSunflower)
+        Me.gbSiloinfo.Controls.Add(Me.lblsunflower)
+        Me.gbSiloinfo.Controls.Add(Me.tbRape)
+        Me.gbSiloinfo.Controls.Add(Me.lblrape)
+        Me.gbSiloinfo.Controls.Add(Me.tbBarley)
+        Me.gbSiloinfo.Controls.Add(Me.lblbarley)
+        Me.gbSiloinfo.Controls.Add(Me.tbWheat)
+        Me.gbSiloinfo.Controls.Add(Me.lblWheat)
+        Me.gbSiloinfo.Font = New System.Drawing.Font("Britannic Bold", 9.75!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.gbSiloinfo.Location = New System.Drawing.Point(455, 83)
+        Me.gbSiloinfo.Name = "gbSiloinfo"
+        Me.gbSiloinfo.Size = New System.Drawing.Size(535, 149)
+        Me.gbSiloinfo.TabIndex = 6
+        Me.gbSiloinfo.TabStop = False
+        Me.gbSiloinfo.Text = "silo information"
         '
         'pbinfosilo
         '
@@ -2250,9 +2250,9 @@ Partial Class Form1
         Me.Controls.Add(Me.btnSave)
         Me.Controls.Add(Me.btnPaypal)
         Me.Controls.Add(Me.lblVersion)
-        Me.Controls.Add(Me.pbSiloinfo)
+        Me.Controls.Add(Me.gbSiloinfo)
         Me.Controls.Add(Me.gbAnimalinfo)
-        Me.Controls.Add(Me.gpMoneyinfo)
+        Me.Controls.Add(Me.gbMoneyinfo)
         Me.Controls.Add(Me.cbPfad)
         Me.Controls.Add(Me.btnPfad)
         Me.Controls.Add(Me.gbSavegameinfo)
@@ -2267,8 +2267,8 @@ Partial Class Form1
         Me.MenuStrip1.PerformLayout()
         Me.gbSavegameinfo.ResumeLayout(False)
         Me.gbSavegameinfo.PerformLayout()
-        Me.gpMoneyinfo.ResumeLayout(False)
-        Me.gpMoneyinfo.PerformLayout()
+        Me.gbMoneyinfo.ResumeLayout(False)
+        Me.gbMoneyinfo.PerformLayout()
         CType(Me.PictureBox8, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox7, System.ComponentModel.ISupportInitialize).EndInit()
         Me.gbAnimalinfo.ResumeLayout(False)
@@ -2325,8 +2325,8 @@ Partial Class Form1
         CType(Me.PictureBox17, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox52, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox15, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.pbSiloinfo.ResumeLayout(False)
-        Me.pbSiloinfo.PerformLayout()
+        Me.gbSiloinfo.ResumeLayout(False)
+        Me.gbSiloinfo.PerformLayout()
         CType(Me.pbinfosilo, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox14, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox13, System.ComponentModel.ISupportInitialize).EndInit()

@@ -16,7 +16,7 @@ Partial Class Form1
     Friend WithEvents Label3 As Label
     Friend WithEvents Label1 As Label
     Friend WithEvents Label2 As Label
-    Friend WithEvents gpMoneyinfo As GroupBox
+    Friend WithEvents gbMoneyinfo As GroupBox
     Friend WithEvents tbLoan As TextBox
     Friend WithEvents tbMoney As TextBox
     Friend WithEvents lblMoney As Label
@@ -34,7 +34,7 @@ Partial Class Form1
     Friend WithEvents lblChicken As Label
     Friend WithEvents tbCows As TextBox
     Friend WithEvents lblCows As Label
-    Friend WithEvents pbSiloinfo As GroupBox
+    Friend WithEvents gbSiloinfo As GroupBox
     Friend WithEvents tbSunflower As TextBox
     Friend WithEvents lblsunflower As Label
     Friend WithEvents tbRape As TextBox
