@@ -67,9 +67,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnPfad_MouseHover(sender As Object, e As EventArgs) Handles btnPfad.MouseHover
-        ' Chr(13) + Chr(10) is a CR/LF pair, which breaks the tooltip onto a second line before
-        ' the folder pattern.
-        ttip1.SetToolTip(btnPfad, "The usual default folder is: " & Chr(13) + Chr(10) & ".\Documents\My Games\FarmingSimulator2017\Savegame*")
+        ' vbCrLf breaks the tooltip onto a second line before the folder pattern.
+        ttip1.SetToolTip(btnPfad, "The usual default folder is: " & vbCrLf & ".\Documents\My Games\FarmingSimulator2017\Savegame*")
     End Sub
 
     Private Sub pbinfoanimal_MouseHover(sender As Object, e As EventArgs) Handles pbinfoanimal.MouseHover
