@@ -1,6 +1,3 @@
-Imports System.IO
-Imports System.Xml.XPath
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
