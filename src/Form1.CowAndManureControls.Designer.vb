@@ -1,6 +1,4 @@
 Partial Class Form1
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents lblcsgrass1 As Label
     Friend WithEvents PictureBox46 As PictureBox
     Friend WithEvents tbcshay1 As TextBox

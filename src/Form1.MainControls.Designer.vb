@@ -1,6 +1,4 @@
 Partial Class Form1
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents FileToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents AboutToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents InfoStripMenuItem As ToolStripMenuItem

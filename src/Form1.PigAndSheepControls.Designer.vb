@@ -1,6 +1,4 @@
 Partial Class Form1
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents PictureBox15 As PictureBox
     Friend WithEvents tblmpig As TextBox
     Friend WithEvents lbllmpig As Label

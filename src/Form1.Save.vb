@@ -1,6 +1,4 @@
 Partial Public Class Form1
-    Inherits Form
-
     ''' <summary>
     ''' Copies every edited value from the form into careerSavegame.xml and vehicles.xml in the
     ''' chosen folder. Both files are loaded and changed in memory first and written only at the

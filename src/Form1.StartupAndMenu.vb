@@ -1,6 +1,4 @@
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
-
     Public Sub New()
         InitializeComponent()
     End Sub

@@ -1,7 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Declared with Dim at class level, so this field is Private to the form. It holds Nothing,
     ''' not an empty string, until code assigns it. Code that reads it before then must allow for
