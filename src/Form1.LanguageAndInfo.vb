@@ -15,8 +15,6 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    'Wird vom Windows Form-Designer benötigt.
-
     ''' <summary>
     ''' This is the same confirmation and redirect as btnPaypal_Click, so a change to the text or
     ''' target belongs in both. The dialog stays English whatever language is selected.

@@ -143,6 +143,7 @@ Partial Public Class Form1
         Next
     End Sub
 
+    'Wird vom Windows Form-Designer benötigt.
     ''' <summary>
     ''' This container is Nothing until assigned. Anything that uses or disposes it must check for
     ''' Nothing first.
